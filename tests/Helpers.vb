@@ -62,14 +62,21 @@ Module Helpers
 
     ''' <summary>
     ''' Runs action and answers each dialog it opens as a user would: a file dialog gets path typed
-    ''' into its file name box, then each dialog's OK. Returns the texts the dialogs held.
+    ''' into its file name box, then each dialog's OK, once. Returns the texts the dialogs held.
     ''' </summary>
     Function Answering(path As String, action As Action) As List(Of String)
         Dim shown As New List(Of String)
-        Dim timer As New Timer With {.Interval = 200}
+        Dim seen As New List(Of Form), answered As New List(Of Form)
+        Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick,
             Sub()
-                For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.AcceptButton IsNot Nothing).ToList()
+                'a dialog is answered at the tick after it is seen, once Mono's file list has drawn its thumbnails
+                For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.AcceptButton IsNot Nothing AndAlso Not answered.Contains(f)).ToList()
+                    If Not seen.Contains(dialog) Then
+                        seen.Add(dialog)
+                        Continue For
+                    End If
+                    answered.Add(dialog)
                     Dim boxes = dialog.Controls.OfType(Of ComboBox).ToList()
                     If boxes.Count > 1 Then boxes(1).Text = path
                     shown.Add(String.Join(" ", dialog.GetType().GetFields(Flags).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(dialog))))
