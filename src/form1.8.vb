@@ -143,6 +143,7 @@ Partial Public Class form1
                 roomData(31)("roomName") = "魔王部屋"
                 maoData("maoName") = "魔王"
                 editData("maoName") = "魔王"
+                outToRoom(31)
 
             ' Room 31 keeps its existing table. Only its name and the boss name are reset.
             Case "31"
