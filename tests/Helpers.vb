@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -13,6 +11,9 @@ Module Helpers
     Function StartWindow() As form1
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Dim window As New form1
+        'at the screen's corner, so the screenshots' areas stay on the screen however many windows came before
+        window.StartPosition = FormStartPosition.Manual
+        window.Location = Point.Empty
         window.Show()
         Application.DoEvents()
         Return window
@@ -71,7 +72,7 @@ Module Helpers
         AddHandler timer.Tick,
             Sub()
                 'a dialog is answered at the tick after it is seen, once Mono's file list has drawn its thumbnails
-                For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.AcceptButton IsNot Nothing AndAlso Not answered.Contains(f)).ToList()
+                For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.AcceptButton IsNot Nothing AndAlso Not answered.Contains(f)).ToList()
                     If Not seen.Contains(dialog) Then
                         seen.Add(dialog)
                         Continue For
@@ -84,8 +85,11 @@ Module Helpers
                 Next
             End Sub
         timer.Start()
-        action()
-        timer.Stop()
+        Try
+            action()
+        Finally
+            timer.Stop()
+        End Try
         Return shown
     End Function
 End Module
