@@ -408,7 +408,8 @@ Partial Public Class form1
         End If
 
         ' 所持装備へのデータ出し入れ
-        If sender.name.ToString.Contains("editEquip") Or sender.name.ToString.Contains("maoEquip") Then
+        If (sender.name.ToString.Contains("editEquip") Or sender.name.ToString.Contains("maoEquip")) And
+                Not sender.name.ToString.Contains("Pur") Then
             ' Equipment fields accept both mob ids and equipment ids.
             If Strings.Left(Id, 2) = "mb" Or Strings.Left(Id, 2) = "eq" Then
                 Select Case Strings.Left(sender.name, 3)
@@ -453,7 +454,8 @@ Partial Public Class form1
 
         End If
         If sender.name.ToString.Contains("Memo") Then
-            editData.Item("roomMemo") = sender.text & catchDataFromID(Id, "name", True)
+            sender.text = sender.text & catchDataFromID(Id, "name", True)
+            editData.Item("roomMemo") = sender.text
         End If
 
         '書き込み

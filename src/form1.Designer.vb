@@ -1229,6 +1229,7 @@ Partial Class form1
         '
         'editRoomMemo
         '
+        Me.editRoomMemo.AllowDrop = True
         Me.editRoomMemo.Location = New System.Drawing.Point(1165, 83)
         Me.editRoomMemo.Name = "editRoomMemo"
         Me.editRoomMemo.Size = New System.Drawing.Size(265, 19)

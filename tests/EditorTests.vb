@@ -82,6 +82,23 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Sub DropsOnPurAndMemoAppendTheName()
+        Using window = StartWindow()
+            DropOnRoom(window, 5, "rm0002", "mb0001", "eq0001")
+            CType(window.Controls("RadioButton05"), RadioButton).PerformClick()
+
+            Raise(window, "editEquip3_DragDrop", window.Controls("editEquipPur1"), Dropped("eq0002"))
+            Assert.Equal({"eq0001", "木の盾"}, {Room(window, 5)("mobEquip1"), Room(window, 5)("equipPur1")})
+            Assert.Equal({"鉄の剣", "木の盾"}, {window.Controls("editEquip1").Text, window.Controls("editEquipPur1").Text})
+
+            window.Controls("editRoomMemo").Text = "入口"
+            Drag(CType(window.Controls("searchListBox1"), ListBox), 5, window.Controls("editRoomMemo"))
+            Assert.Equal("入口ゴブリン", Room(window, 5)("roomMemo"))
+            Assert.Equal("入口ゴブリン", Lines(window.Controls("Room05")).Last())
+        End Using
+    End Sub
+
+    <Fact>
     Sub EditorRefusesBadTextAndDuplicateSkills()
         Using window = StartWindow()
             DropOnRoom(window, 5, "rm0002")
