@@ -146,7 +146,9 @@ Partial Public Class form1
                     itami(i) = itami(i + 1)
                 Next
 
-                ReDim Preserve itami(UBound(itami) - 1)
+                ' itami is the freeList array itself, which keeps its 31 slots, so the last slot is
+                ' freed in place.
+                itami(UBound(itami)) = ""
 
             End If
 
@@ -262,9 +264,7 @@ Partial Public Class form1
             Dim ar = list(x)
 
             If ar IsNot Nothing Then
-                ' String.Contains is a substring test, so an existing entry that merely contains
-                ' target also blocks the add.
-                If ar.Contains(target) = True Then
+                If ar = target Then
                     canAdd = False
                     Exit For
                 End If

@@ -88,6 +88,15 @@ Public Class JobTests
             Raise(window, "freeListBox1_MouseDown", list, New MouseEventArgs(MouseButtons.Right, 2, item.X + 5, item.Y + 2, 0))
             Assert.Equal({"木の盾"}, Listed(list))
             Assert.Equal({"eq0002", ""}, CType(Field(window, "freeList2"), String()).Take(2))
+
+            'a full list that loses an item takes the next drop in its last slot
+            For n = 1 To 30
+                Raise(window, "freeListBox1_DragDrop", list, Dropped("mb1" & n.ToString("000")))
+            Next
+            Raise(window, "freeListBox1_MouseDown", list, New MouseEventArgs(MouseButtons.Right, 2, item.X + 5, item.Y + 2, 0))
+            Raise(window, "freeListBox1_DragDrop", list, Dropped("sk0001"))
+            Assert.Equal(31, list.Items.Count)
+            Assert.Equal({"mb1030", "sk0001"}, CType(Field(window, "freeList2"), String()).Skip(29))
         End Using
     End Sub
 
