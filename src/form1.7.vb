@@ -517,8 +517,11 @@ Partial Public Class form1
         ' saveFile returning "" skips the save; the bitmap is disposed either way.
         If savePass <> "" Then
             ' Always written as BMP, whatever extension the path has.
-            bmp.Save(savePass, System.Drawing.Imaging.ImageFormat.Bmp)
-            bmp.Dispose()
+            Try
+                bmp.Save(savePass, System.Drawing.Imaging.ImageFormat.Bmp)
+            Finally
+                bmp.Dispose()
+            End Try
             Return 0
 
         Else
