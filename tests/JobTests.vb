@@ -84,8 +84,7 @@ Public Class JobTests
             Assert.Equal("mb0003", Room(window, 5)("mobName1"))
             Assert.Contains("ゴースト", window.Controls("Room05").Text)
 
-            Dim item = list.GetItemRectangle(0)
-            Raise(window, "freeListBox1_MouseDown", list, New MouseEventArgs(MouseButtons.Right, 2, item.X + 5, item.Y + 2, 0))
+            Raise(window, "freeListBox1_MouseDown", list, Clicks(MouseButtons.Right, 2))
             Assert.Equal({"木の盾"}, Listed(list))
             Assert.Equal({"eq0002", ""}, CType(Field(window, "freeList2"), String()).Take(2))
 
@@ -93,7 +92,7 @@ Public Class JobTests
             For n = 1 To 30
                 Raise(window, "freeListBox1_DragDrop", list, Dropped("mb1" & n.ToString("000")))
             Next
-            Raise(window, "freeListBox1_MouseDown", list, New MouseEventArgs(MouseButtons.Right, 2, item.X + 5, item.Y + 2, 0))
+            Raise(window, "freeListBox1_MouseDown", list, Clicks(MouseButtons.Right, 2))
             Raise(window, "freeListBox1_DragDrop", list, Dropped("sk0001"))
             Assert.Equal(31, list.Items.Count)
             Assert.Equal({"mb1030", "sk0001"}, CType(Field(window, "freeList2"), String()).Skip(29))
