@@ -2,7 +2,7 @@ Partial Public Class form1
     Inherits System.Windows.Forms.Form
 
     Public Function catchDataFromNAME(target As String, index As String, type As String)
-        Dim re As String = ""
+        Dim result As String = ""
         Dim n2 As String = Strings.Right(target, 4)
         If target Is Nothing Then
             Return ""
@@ -15,92 +15,92 @@ Partial Public Class form1
                 For i = 0 To roomDataBase.Length - 1
                     ' The first row with a matching name wins, so duplicate names hide later rows.
                     If roomDataBase(i)("name") = target Then
-                        re = roomDataBase(i).Item(index)
+                        result = roomDataBase(i).Item(index)
                         Exit For
                     End If
                 Next
             Case "mb"
                 For i = 0 To mobDataBase.Length - 1
                     If mobDataBase(i)("name") = target Then
-                        re = mobDataBase(i).Item(index)
+                        result = mobDataBase(i).Item(index)
                         Exit For
                     End If
                 Next
             Case "sk"
                 For i = 0 To skillDataBase.Length - 1
                     If skillDataBase(i)("name") = target Then
-                        re = skillDataBase(i).Item(index)
+                        result = skillDataBase(i).Item(index)
                         Exit For
                     End If
                 Next
             Case "eq"
                 For i = 0 To equipDataBase.Length - 1
                     If equipDataBase(i)("name") = target Then
-                        re = equipDataBase(i).Item(index)
+                        result = equipDataBase(i).Item(index)
                         Exit For
                     End If
                 Next
             Case "ac"
                 For i = 0 To accDataBase.Length - 1
                     If accDataBase(i)("name") = target Then
-                        re = accDataBase(i).Item(index)
+                        result = accDataBase(i).Item(index)
                         Exit For
                     End If
                 Next
         End Select
         ' An unknown type, a name with no match or an empty field all return the name unchanged,
         ' so callers always get text back.
-        If re = "" Then
-            re = target
+        If result = "" Then
+            result = target
         End If
-        Return re
+        Return result
     End Function
 
     Public Function catchTableFromID(target As String)
-        Dim ree As Hashtable
-        Dim n1 As String = Strings.Left(target, 2)
+        Dim result As Hashtable
+        Dim prefix As String = Strings.Left(target, 2)
         Dim n2 As String = Strings.Right(target, 4)
 
         ' The first two characters of the id pick the table, so "mb…" ids only search monsters;
         ' without a match Nothing is returned.
-        Select Case n1
+        Select Case prefix
             Case "rm"
                 For i = 0 To roomDataBase.Length - 1
                     If roomDataBase(i)("id") = target Then
-                        ree = roomDataBase(i)
+                        result = roomDataBase(i)
                         Exit For
                     End If
                 Next
             Case "mb"
                 For i = 0 To mobDataBase.Length - 1
                     If mobDataBase(i)("id") = target Then
-                        ree = mobDataBase(i)
+                        result = mobDataBase(i)
                         Exit For
                     End If
                 Next
             Case "sk"
                 For i = 0 To skillDataBase.Length - 1
                     If skillDataBase(i)("id") = target Then
-                        ree = skillDataBase(i)
+                        result = skillDataBase(i)
                         Exit For
                     End If
                 Next
             Case "eq"
                 For i = 0 To equipDataBase.Length - 1
                     If equipDataBase(i)("id") = target Then
-                        ree = equipDataBase(i)
+                        result = equipDataBase(i)
                         Exit For
                     End If
                 Next
             Case "ac"
                 For i = 0 To accDataBase.Length - 1
                     If accDataBase(i)("id") = target Then
-                        ree = accDataBase(i)
+                        result = accDataBase(i)
                         Exit For
                     End If
                 Next
         End Select
-        Return ree
+        Return result
     End Function
 
     Public Function search(target As String, elem As String, type As String)
@@ -158,22 +158,22 @@ Partial Public Class form1
     End Function
 
     Public Function catchDataBase(target As String)
-        Dim re() As Hashtable
+        Dim result() As Hashtable
         ' The stored array itself is returned, so writes through it change the database; an
         ' unknown key gives Nothing.
         Select Case target
             Case "rm"
-                re = roomDataBase
+                result = roomDataBase
             Case "mb"
-                re = mobDataBase
+                result = mobDataBase
             Case "sk"
-                re = skillDataBase
+                result = skillDataBase
             Case "eq"
-                re = equipDataBase
+                result = equipDataBase
             Case "ac"
-                re = accDataBase
+                result = accDataBase
         End Select
-        Return re
+        Return result
     End Function
 
     Public Function initRooms(order As String)
@@ -213,7 +213,7 @@ Partial Public Class form1
 
     Public Function saveEncode(targetFile As String)
 
-        Dim ro() As String
+        Dim freeList() As String
         Dim out As String = ""
         Dim out2 As String = ""
         ' Sections are split by $a$, records by $b$, and boss key/value pairs by $c$; room fields
@@ -250,20 +250,20 @@ Partial Public Class form1
         For i = 1 To 3
             Select Case i
                 Case "3"
-                    ro = freeList3
+                    freeList = freeList3
                 Case "2"
-                    ro = freeList2
+                    freeList = freeList2
                 Case "1"
-                    ro = freeList1
+                    freeList = freeList1
             End Select
             out = out & "$b$freeList" & i
-            For e = 0 To ro.Length - 1
+            For e = 0 To freeList.Length - 1
                 ' A free list is written only up to its first empty entry; anything after a blank
                 ' is dropped.
-                If ro(e) = "" Then
+                If freeList(e) = "" Then
                     Exit For
                 End If
-                out = out & "$c$" & ro(e)
+                out = out & "$c$" & freeList(e)
             Next
 
         Next

@@ -52,7 +52,7 @@ Partial Public Class form1
     Private Sub searchListBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles searchListBox1.MouseDown
         Dim lst As ListBox = CType(sender, ListBox)
         Dim index As Integer = lst.IndexFromPoint(e.X, e.Y)
-        Dim itami = searchList1
+        Dim list = searchList1
 
         If e.Button = MouseButtons.Left Then
             DebugTextBox.Text = sender.text
@@ -60,7 +60,7 @@ Partial Public Class form1
             If index > -1 Then
                 ' searchList1 is indexed by list box row; IndexFromPoint returns -1 below the last
                 ' item, which the check above excludes.
-                Dim itemValue As String = itami(index).Item("id")
+                Dim itemValue As String = list(index).Item("id")
 
                 If itemValue <> "" Then
                     'success
@@ -85,11 +85,11 @@ Partial Public Class form1
                 'success
                 sender.items.removeAt(index)
 
-                For i As Integer = index To UBound(itami) - 1
-                    itami(i) = itami(i + 1)
+                For i As Integer = index To UBound(list) - 1
+                    list(i) = list(i + 1)
                 Next
 
-                ReDim Preserve itami(UBound(itami) - 1)
+                ReDim Preserve list(UBound(list) - 1)
 
             End If
 
@@ -104,18 +104,18 @@ Partial Public Class form1
         Dim lst As ListBox = CType(sender, ListBox)
         Dim index As Integer = lst.IndexFromPoint(e.X, e.Y)
         ' freeList1 is the default, so roomPool1 and any unlisted sender read freeList1.
-        Dim itami As String() = freeList1
+        Dim list As String() = freeList1
         Select Case sender.name
-            Case "freeListBox1" : itami = freeList1
-            Case "freeListBox2" : itami = freeList2
-            Case "freeListBox3" : itami = freeList3
+            Case "freeListBox1" : list = freeList1
+            Case "freeListBox2" : list = freeList2
+            Case "freeListBox3" : list = freeList3
         End Select
 
         If e.Button = MouseButtons.Left Then
             DebugTextBox.Text = sender.text
 
             If index > -1 Then
-                Dim itemValue As String = itami(index)
+                Dim itemValue As String = list(index)
 
                 ' An unfilled slot, Nothing or "", clears the selection instead of starting a
                 ' drag.
@@ -142,13 +142,13 @@ Partial Public Class form1
 
                 ' Later entries move down one so array positions keep matching list box rows after
                 ' RemoveAt.
-                For i As Integer = index To UBound(itami) - 1
-                    itami(i) = itami(i + 1)
+                For i As Integer = index To UBound(list) - 1
+                    list(i) = list(i + 1)
                 Next
 
-                ' itami is the freeList array itself, which keeps its 31 slots, so the last slot is
+                ' list is the freeList array itself, which keeps its 31 slots, so the last slot is
                 ' freed in place.
-                itami(UBound(itami)) = ""
+                list(UBound(list)) = ""
 
             End If
 
@@ -425,7 +425,7 @@ Partial Public Class form1
     Public Function PICKEL(num As String)
         '選択されたボックス
 
-        Dim select2 = {{"01", "07", "13", "19", "25"},
+        Dim columns = {{"01", "07", "13", "19", "25"},
                        {"02", "08", "14", "20", "26"},
                        {"03", "09", "15", "21", "27"}}
 
@@ -438,13 +438,13 @@ Partial Public Class form1
         If num = "" Or num = "3" Then
             Return 0
         Else
-            ' Each pass hides one column of select2 and moves Room31 and RadioButton31 125 px
+            ' Each pass hides one of the columns and moves Room31 and RadioButton31 125 px
             ' right: "1" hides two columns and puts Room31 at X 265, "0" hides all three at X 390.
             ' A value above 3 runs no pass; a non-numeric value makes Integer.Parse throw.
             For x As Integer = 0 To (2 - Integer.Parse(num))
                 For i As Integer = 0 To 4
                     For Each ctrl In Me.Controls
-                        If ctrl.name = "Room" & select2(x, i) Or ctrl.name = "RadioButton" & select2(x, i) Then
+                        If ctrl.name = "Room" & columns(x, i) Or ctrl.name = "RadioButton" & columns(x, i) Then
                             ctrl.visible = False
                         End If
                     Next

@@ -229,14 +229,14 @@ Partial Public Class form1
     Function addToRoom(targetText As String, num As VariantType)
         ' The first two characters of the dragged text pick the target: "mb" for a monster, "eq"
         ' for equipment, "rm" for a room, "ac" for an accessory. Any other prefix is ignored.
-        Dim ini_str As String = Strings.Left(targetText, 2)
+        Dim prefix As String = Strings.Left(targetText, 2)
         ' checkRoomType returns the room's slot count, so the loops below run from slot 1 to that
         ' count. A count of 3 gives insert_num 2, covering mobName1 to mobName3. When every slot
         ' is filled, the drop is ignored.
         Dim insert_num As String = Integer.Parse(checkRoomType(roomData(num)("roomName"), "num")) - 1
         Dim i As Integer
 
-        Select Case ini_str
+        Select Case prefix
             Case "mb"
                 For i = 0 To CInt(insert_num)
                     If roomData(num)("mobName" & i + 1) Is Nothing Or roomData(num)("mobName" & i + 1) = "" Then
@@ -440,10 +440,10 @@ Partial Public Class form1
         Return res
     End Function
     Function checkNGchar(target As String)
-        Dim str As Char() = {","c, "$"c, "_"c}
+        Dim ngChars As Char() = {","c, "$"c, "_"c}
 
-        For i = 0 To str.Length - 1
-            If target.Contains(str(i)) Then
+        For i = 0 To ngChars.Length - 1
+            If target.Contains(ngChars(i)) Then
                 Return False
             End If
         Next
