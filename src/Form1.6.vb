@@ -320,7 +320,7 @@ Partial Public Class form1
 
         Return newTarget
     End Function
-    Private Sub RadioButton02_Click_1(sender As Object, e As EventArgs) Handles RadioButton01.Click, RadioButton02.Click, RadioButton03.Click, RadioButton04.Click, RadioButton05.Click, _
+    Private Sub RadioButton_Click(sender As Object, e As EventArgs) Handles RadioButton01.Click, RadioButton02.Click, RadioButton03.Click, RadioButton04.Click, RadioButton05.Click, _
         RadioButton06.Click, RadioButton07.Click, RadioButton08.Click, RadioButton09.Click, RadioButton10.Click, _
         RadioButton11.Click, RadioButton12.Click, RadioButton13.Click, RadioButton14.Click, RadioButton15.Click, _
         RadioButton16.Click, RadioButton17.Click, RadioButton18.Click, RadioButton19.Click, RadioButton20.Click, _
@@ -340,7 +340,7 @@ Partial Public Class form1
         inputProperty(roomNum)
 
     End Sub
-    Private Sub Room30_DoubleClick(sender As Object, e As EventArgs) Handles Room01.DoubleClick, Room02.DoubleClick, Room03.DoubleClick, Room04.DoubleClick, Room05.DoubleClick, _
+    Private Sub Room_DoubleClick(sender As Object, e As EventArgs) Handles Room01.DoubleClick, Room02.DoubleClick, Room03.DoubleClick, Room04.DoubleClick, Room05.DoubleClick, _
         Room06.DoubleClick, Room07.DoubleClick, Room08.DoubleClick, Room09.DoubleClick, Room10.DoubleClick, _
         Room11.DoubleClick, Room12.DoubleClick, Room13.DoubleClick, Room14.DoubleClick, Room15.DoubleClick, _
         Room16.DoubleClick, Room17.DoubleClick, Room18.DoubleClick, Room19.DoubleClick, Room20.DoubleClick, _
@@ -361,7 +361,7 @@ Partial Public Class form1
 
     End Sub
 
-    Private Sub editEquip3_DragDrop(sender As Object, e As DragEventArgs) Handles editRoomName.DragDrop, editMobName1.DragDrop, editEquip1.DragDrop, editMobPur1.DragDrop, editEquipPur1.DragDrop, _
+    Private Sub editer_DragDrop(sender As Object, e As DragEventArgs) Handles editRoomName.DragDrop, editMobName1.DragDrop, editEquip1.DragDrop, editMobPur1.DragDrop, editEquipPur1.DragDrop, _
         editSkill11.DragDrop, editSkill31.DragDrop, editSkill21.DragDrop, editSkill41.DragDrop, editSkill42.DragDrop, _
         editSkill22.DragDrop, editSkill32.DragDrop, editSkill12.DragDrop, editEquipPur2.DragDrop, editMobPur2.DragDrop, _
         editEquip2.DragDrop, editMobName2.DragDrop, editSkill43.DragDrop, editSkill23.DragDrop, editSkill33.DragDrop, _

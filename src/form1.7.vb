@@ -100,7 +100,7 @@ Partial Public Class form1
 
 
     'Free障害物用のマウスダウン
-    Private Sub freeListBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles freeListBox1.MouseDown, freeListBox2.MouseDown, freeListBox3.MouseDown, roomPool1.MouseDown
+    Private Sub freeListBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles freeListBox1.MouseDown, freeListBox2.MouseDown, freeListBox3.MouseDown, roomPool1.MouseDown
         Dim lst As ListBox = CType(sender, ListBox)
         Dim index As Integer = lst.IndexFromPoint(e.X, e.Y)
         ' freeList1 is the default, so roomPool1 and any unlisted sender read freeList1.
@@ -159,7 +159,7 @@ Partial Public Class form1
     End Sub
 
     'Freeシリーズのドロップ
-    Private Sub freeListBox1_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles freeListBox1.DragEnter, freeListBox2.DragEnter, freeListBox3.DragEnter
+    Private Sub freeListBox_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles freeListBox1.DragEnter, freeListBox2.DragEnter, freeListBox3.DragEnter
         If e.Data.GetDataPresent(GetType(String)) Then
             e.Effect = DragDropEffects.Move
         Else
@@ -187,7 +187,7 @@ Partial Public Class form1
     End Function
 
     '検索
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles searchButton.Click
+    Private Sub searchButton_Click(sender As Object, e As EventArgs) Handles searchButton.Click
         search(searchTextBox1.Text, checkSearchMenu("elem"), checkSearchMenu("type"))
 
     End Sub
@@ -323,7 +323,7 @@ Partial Public Class form1
     End Function
 
 
-    Private Sub freeListBox1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles freeListBox1.DragDrop, freeListBox2.DragDrop, freeListBox3.DragDrop
+    Private Sub freeListBox_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles freeListBox1.DragDrop, freeListBox2.DragDrop, freeListBox3.DragDrop
 
         Dim itemText As String = CType(e.Data.GetData(GetType(System.String)), String)
         Dim listNum As String = Microsoft.VisualBasic.Right(sender.name, 1)
@@ -340,7 +340,7 @@ Partial Public Class form1
     ''' <summary>
     ''' Every filter or search text change reruns the search at once.
     ''' </summary>
-    Private Sub elemCheck87_CheckedChanged(sender As Object, e As EventArgs) Handles elemCheck87.CheckedChanged, elemCheck92.CheckedChanged, elemCheck91.CheckedChanged, elemCheck90.CheckedChanged, elemCheck89.CheckedChanged, elemCheck88.CheckedChanged, elemCheck86.CheckedChanged, elemCheck85.CheckedChanged, elemCheck84.CheckedChanged, elemCheck83.CheckedChanged, elemCheck82.CheckedChanged, elemCheck81.CheckedChanged, elemCheck80.CheckedChanged, elemCheck79.CheckedChanged, elemCheck78.CheckedChanged, elemCheck77.CheckedChanged, elemCheck76.CheckedChanged, elemCheck75.CheckedChanged, elemCheck74.CheckedChanged, elemCheck73.CheckedChanged, elemCheck72.CheckedChanged, elemCheck71.CheckedChanged, elemCheck70.CheckedChanged, elemCheck69.CheckedChanged, elemCheck68.CheckedChanged, elemCheck67.CheckedChanged, elemCheck66.CheckedChanged, elemCheck65.CheckedChanged, elemCheck64.CheckedChanged, elemCheck63.CheckedChanged, elemCheck62.CheckedChanged, elemCheck61.CheckedChanged, elemCheck60.CheckedChanged, elemCheck59.CheckedChanged, elemCheck58.CheckedChanged, elemCheck57.CheckedChanged, elemCheck56.CheckedChanged, elemCheck55.CheckedChanged, elemCheck54.CheckedChanged, elemCheck53.CheckedChanged, elemCheck52.CheckedChanged, elemCheck51.CheckedChanged, elemCheck50.CheckedChanged, elemCheck49.CheckedChanged, elemCheck48.CheckedChanged, elemCheck47.CheckedChanged, elemCheck46.CheckedChanged, elemCheck45.CheckedChanged, elemCheck44.CheckedChanged, elemCheck43.CheckedChanged, elemCheck42.CheckedChanged, elemCheck41.CheckedChanged, elemCheck40.CheckedChanged, elemCheck39.CheckedChanged, elemCheck38.CheckedChanged, elemCheck37.CheckedChanged, elemCheck36.CheckedChanged, elemCheck35.CheckedChanged, elemCheck34.CheckedChanged, elemCheck33.CheckedChanged, elemCheck32.CheckedChanged, elemCheck31.CheckedChanged, elemCheck30.CheckedChanged, elemCheck29.CheckedChanged, elemCheck28.CheckedChanged, elemCheck27.CheckedChanged, elemCheck26.CheckedChanged, elemCheck25.CheckedChanged, elemCheck24.CheckedChanged, elemCheck23.CheckedChanged, elemCheck22.CheckedChanged, elemCheck21.CheckedChanged, elemCheck20.CheckedChanged, elemCheck19.CheckedChanged, elemCheck18.CheckedChanged, elemCheck17.CheckedChanged, elemCheck16.CheckedChanged, elemCheck15.CheckedChanged, elemCheck14.CheckedChanged, elemCheck13.CheckedChanged, elemCheck12.CheckedChanged, elemCheck11.CheckedChanged, elemCheck10.CheckedChanged, elemCheck9.CheckedChanged, elemCheck8.CheckedChanged, elemCheck7.CheckedChanged, elemCheck6.CheckedChanged, elemCheck5.CheckedChanged, elemCheck4.CheckedChanged, elemCheck3.CheckedChanged, elemCheck2.CheckedChanged, elemCheck1.CheckedChanged, typeCheckrm.CheckedChanged, typeCheckmb.CheckedChanged, typeChecksk.CheckedChanged, typeCheckeq.CheckedChanged, typeCheckac.CheckedChanged, searchTextBox1.TextChanged
+    Private Sub searchMenu_Changed(sender As Object, e As EventArgs) Handles elemCheck87.CheckedChanged, elemCheck92.CheckedChanged, elemCheck91.CheckedChanged, elemCheck90.CheckedChanged, elemCheck89.CheckedChanged, elemCheck88.CheckedChanged, elemCheck86.CheckedChanged, elemCheck85.CheckedChanged, elemCheck84.CheckedChanged, elemCheck83.CheckedChanged, elemCheck82.CheckedChanged, elemCheck81.CheckedChanged, elemCheck80.CheckedChanged, elemCheck79.CheckedChanged, elemCheck78.CheckedChanged, elemCheck77.CheckedChanged, elemCheck76.CheckedChanged, elemCheck75.CheckedChanged, elemCheck74.CheckedChanged, elemCheck73.CheckedChanged, elemCheck72.CheckedChanged, elemCheck71.CheckedChanged, elemCheck70.CheckedChanged, elemCheck69.CheckedChanged, elemCheck68.CheckedChanged, elemCheck67.CheckedChanged, elemCheck66.CheckedChanged, elemCheck65.CheckedChanged, elemCheck64.CheckedChanged, elemCheck63.CheckedChanged, elemCheck62.CheckedChanged, elemCheck61.CheckedChanged, elemCheck60.CheckedChanged, elemCheck59.CheckedChanged, elemCheck58.CheckedChanged, elemCheck57.CheckedChanged, elemCheck56.CheckedChanged, elemCheck55.CheckedChanged, elemCheck54.CheckedChanged, elemCheck53.CheckedChanged, elemCheck52.CheckedChanged, elemCheck51.CheckedChanged, elemCheck50.CheckedChanged, elemCheck49.CheckedChanged, elemCheck48.CheckedChanged, elemCheck47.CheckedChanged, elemCheck46.CheckedChanged, elemCheck45.CheckedChanged, elemCheck44.CheckedChanged, elemCheck43.CheckedChanged, elemCheck42.CheckedChanged, elemCheck41.CheckedChanged, elemCheck40.CheckedChanged, elemCheck39.CheckedChanged, elemCheck38.CheckedChanged, elemCheck37.CheckedChanged, elemCheck36.CheckedChanged, elemCheck35.CheckedChanged, elemCheck34.CheckedChanged, elemCheck33.CheckedChanged, elemCheck32.CheckedChanged, elemCheck31.CheckedChanged, elemCheck30.CheckedChanged, elemCheck29.CheckedChanged, elemCheck28.CheckedChanged, elemCheck27.CheckedChanged, elemCheck26.CheckedChanged, elemCheck25.CheckedChanged, elemCheck24.CheckedChanged, elemCheck23.CheckedChanged, elemCheck22.CheckedChanged, elemCheck21.CheckedChanged, elemCheck20.CheckedChanged, elemCheck19.CheckedChanged, elemCheck18.CheckedChanged, elemCheck17.CheckedChanged, elemCheck16.CheckedChanged, elemCheck15.CheckedChanged, elemCheck14.CheckedChanged, elemCheck13.CheckedChanged, elemCheck12.CheckedChanged, elemCheck11.CheckedChanged, elemCheck10.CheckedChanged, elemCheck9.CheckedChanged, elemCheck8.CheckedChanged, elemCheck7.CheckedChanged, elemCheck6.CheckedChanged, elemCheck5.CheckedChanged, elemCheck4.CheckedChanged, elemCheck3.CheckedChanged, elemCheck2.CheckedChanged, elemCheck1.CheckedChanged, typeCheckrm.CheckedChanged, typeCheckmb.CheckedChanged, typeChecksk.CheckedChanged, typeCheckeq.CheckedChanged, typeCheckac.CheckedChanged, searchTextBox1.TextChanged
         Dim labelText As String = ""
 
         If searchTextBox1.Text <> "" Then
@@ -356,7 +356,7 @@ Partial Public Class form1
 
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         clearTab("searchTab1")
 
     End Sub
@@ -382,7 +382,7 @@ Partial Public Class form1
     End Function
 
     'プレースホルダ
-    Private Sub maoSkill5_TextChanged(sender As Object, e As EventArgs) Handles editRoomName.TextChanged, editRoomMemo.TextChanged, editMobName1.TextChanged, editEquip1.TextChanged, editMobPur1.TextChanged, editEquipPur1.TextChanged, editSkill11.TextChanged, editSkill21.TextChanged, editSkill31.TextChanged, editSkill41.TextChanged, editSkill42.TextChanged, editSkill22.TextChanged, editSkill32.TextChanged, editSkill12.TextChanged, editEquipPur2.TextChanged, editMobPur2.TextChanged, editEquip2.TextChanged, editMobName2.TextChanged, editSkill43.TextChanged, editSkill23.TextChanged, editSkill33.TextChanged, editSkill13.TextChanged, editEquipPur3.TextChanged, editMobPur3.TextChanged, editEquip3.TextChanged, editMobName3.TextChanged, editSkill44.TextChanged, editSkill24.TextChanged, editSkill34.TextChanged, editSkill14.TextChanged, editEquipPur4.TextChanged, editMobPur4.TextChanged, editEquip4.TextChanged, editMobName4.TextChanged, editSkill45.TextChanged, editSkill25.TextChanged, editSkill35.TextChanged, editSkill15.TextChanged, editEquipPur5.TextChanged, editMobPur5.TextChanged, editEquip5.TextChanged, editMobName5.TextChanged, maoSkill4.TextChanged, maoSkill2.TextChanged, maoSkill3.TextChanged, maoSkill1.TextChanged, maoEquipPur.TextChanged, maoPur.TextChanged, maoEquip.TextChanged, maoName.TextChanged, maoSkill5.TextChanged, editAcc.TextChanged
+    Private Sub editer_TextChanged(sender As Object, e As EventArgs) Handles editRoomName.TextChanged, editRoomMemo.TextChanged, editMobName1.TextChanged, editEquip1.TextChanged, editMobPur1.TextChanged, editEquipPur1.TextChanged, editSkill11.TextChanged, editSkill21.TextChanged, editSkill31.TextChanged, editSkill41.TextChanged, editSkill42.TextChanged, editSkill22.TextChanged, editSkill32.TextChanged, editSkill12.TextChanged, editEquipPur2.TextChanged, editMobPur2.TextChanged, editEquip2.TextChanged, editMobName2.TextChanged, editSkill43.TextChanged, editSkill23.TextChanged, editSkill33.TextChanged, editSkill13.TextChanged, editEquipPur3.TextChanged, editMobPur3.TextChanged, editEquip3.TextChanged, editMobName3.TextChanged, editSkill44.TextChanged, editSkill24.TextChanged, editSkill34.TextChanged, editSkill14.TextChanged, editEquipPur4.TextChanged, editMobPur4.TextChanged, editEquip4.TextChanged, editMobName4.TextChanged, editSkill45.TextChanged, editSkill25.TextChanged, editSkill35.TextChanged, editSkill15.TextChanged, editEquipPur5.TextChanged, editMobPur5.TextChanged, editEquip5.TextChanged, editMobName5.TextChanged, maoSkill4.TextChanged, maoSkill2.TextChanged, maoSkill3.TextChanged, maoSkill1.TextChanged, maoEquipPur.TextChanged, maoPur.TextChanged, maoEquip.TextChanged, maoName.TextChanged, maoSkill5.TextChanged, editAcc.TextChanged
 
     End Sub
 
@@ -492,7 +492,7 @@ Partial Public Class form1
         Return 0
     End Function
 
-    Private Sub ssButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles roomSSButton.Click
+    Private Sub roomSSButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles roomSSButton.Click
         roomSSButton.Focus()
         screenshot("Edit")
 

@@ -110,7 +110,7 @@ Partial Public Class form1
         DebugTextBox.Text = saveFile("file")
     End Sub
 
-    Private Sub QRButton_Click(sender As Object, e As EventArgs) Handles saveQRButton.Click
+    Private Sub saveQRButton_Click(sender As Object, e As EventArgs) Handles saveQRButton.Click
         saveEncode(saveFile("file"))
     End Sub
 
@@ -165,7 +165,7 @@ Partial Public Class form1
         loadEdit(nowRoomNum)
         Return 0
     End Function
-    Private Sub RadioButton31_MouseDown(sender As Object, e As MouseEventArgs) Handles _
+    Private Sub RadioButton_MouseDown(sender As Object, e As MouseEventArgs) Handles _
     RadioButton01.MouseDown, RadioButton02.MouseDown, RadioButton03.MouseDown, RadioButton04.MouseDown, RadioButton05.MouseDown,
     RadioButton06.MouseDown, RadioButton07.MouseDown, RadioButton08.MouseDown, RadioButton09.MouseDown, RadioButton10.MouseDown, RadioButton11.MouseDown,
     RadioButton12.MouseDown, RadioButton13.MouseDown, RadioButton14.MouseDown, RadioButton15.MouseDown, RadioButton16.MouseDown, RadioButton17.MouseDown,
@@ -180,7 +180,7 @@ Partial Public Class form1
             End If
         End If
     End Sub
-    Private Sub editMobName3_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles _
+    Private Sub dropTarget_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles _
         Room01.DragEnter, Room02.DragEnter, Room03.DragEnter, Room04.DragEnter, Room05.DragEnter, Room06.DragEnter, Room07.DragEnter,
         Room08.DragEnter, Room09.DragEnter, Room10.DragEnter, Room11.DragEnter, Room12.DragEnter, Room13.DragEnter, Room14.DragEnter,
         Room15.DragEnter, Room16.DragEnter, Room17.DragEnter, Room18.DragEnter, Room19.DragEnter, Room20.DragEnter, Room21.DragEnter,
@@ -208,7 +208,7 @@ Partial Public Class form1
         End If
     End Sub
 
-    Private Sub Room31_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles _
+    Private Sub Room_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles _
         Room01.DragDrop, Room02.DragDrop, Room03.DragDrop, Room04.DragDrop, Room05.DragDrop, Room06.DragDrop, Room07.DragDrop,
         Room08.DragDrop, Room09.DragDrop, Room10.DragDrop, Room11.DragDrop, Room12.DragDrop, Room13.DragDrop, Room14.DragDrop, Room15.DragDrop, Room16.DragDrop, Room17.DragDrop,
         Room18.DragDrop, Room19.DragDrop, Room20.DragDrop, Room21.DragDrop, Room22.DragDrop, Room23.DragDrop, Room24.DragDrop, Room25.DragDrop, Room26.DragDrop, Room27.DragDrop,
@@ -369,7 +369,7 @@ Partial Public Class form1
 
     End Sub
 
-    Private Sub editEquip3_KeyDown(sender As Object, e As KeyEventArgs) Handles _
+    Private Sub editer_KeyDown(sender As Object, e As KeyEventArgs) Handles _
         editRoomName.KeyDown, editMobName1.KeyDown, editEquip1.KeyDown, editMobPur1.KeyDown, editEquipPur1.KeyDown,
         editSkill11.KeyDown, editSkill31.KeyDown, editSkill21.KeyDown, editSkill41.KeyDown,
         editSkill42.KeyDown, editSkill22.KeyDown, editSkill32.KeyDown, editSkill12.KeyDown,

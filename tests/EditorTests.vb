@@ -54,7 +54,7 @@ Public Class EditorTests
             Assert.NotEqual(window.Controls("Room04").BackColor, window.Controls("Room05").BackColor)
 
             Dim home = window.Controls("editMobName1").Location
-            Raise(window, "Room30_DoubleClick", window.Controls("Room31"), EventArgs.Empty)
+            Raise(window, "Room_DoubleClick", window.Controls("Room31"), EventArgs.Empty)
 
             Assert.Equal({False, True, True}, {"editMobName1", "maoName", "maoSkill5"}.Select(Function(n) window.Controls(n).Visible))
             Assert.Equal({"魔王部屋", "魔王"}, {window.Controls("editRoomName").Text, window.Controls("maoName").Text})
@@ -70,9 +70,9 @@ Public Class EditorTests
             DropOnRoom(window, 5, "rm0002")
             CType(window.Controls("RadioButton05"), RadioButton).PerformClick()
 
-            Raise(window, "editEquip3_DragDrop", window.Controls("editMobName1"), Dropped("mb0003"))
+            Raise(window, "editer_DragDrop", window.Controls("editMobName1"), Dropped("mb0003"))
             window.Controls("editMobName2").Text = "ゴブリン"
-            Raise(window, "editEquip3_KeyDown", window.Controls("editMobName2"), New KeyEventArgs(Keys.Enter))
+            Raise(window, "editer_KeyDown", window.Controls("editMobName2"), New KeyEventArgs(Keys.Enter))
             window.Controls("editRoomMemo").Text = "入口"
             CType(window.Controls("Button1"), Button).PerformClick()
 
@@ -87,7 +87,7 @@ Public Class EditorTests
             DropOnRoom(window, 5, "rm0002", "mb0001", "eq0001")
             CType(window.Controls("RadioButton05"), RadioButton).PerformClick()
 
-            Raise(window, "editEquip3_DragDrop", window.Controls("editEquipPur1"), Dropped("eq0002"))
+            Raise(window, "editer_DragDrop", window.Controls("editEquipPur1"), Dropped("eq0002"))
             Assert.Equal({"eq0001", "木の盾"}, {Room(window, 5)("mobEquip1"), Room(window, 5)("equipPur1")})
             Assert.Equal({"鉄の剣", "木の盾"}, {window.Controls("editEquip1").Text, window.Controls("editEquipPur1").Text})
 
@@ -111,9 +111,9 @@ Public Class EditorTests
                 Assert.Null(Room(window, 5)("mobName1"))
             Next
 
-            Raise(window, "editEquip3_DragDrop", window.Controls("editSkill11"), Dropped("sk0001"))
-            Raise(window, "editEquip3_DragDrop", window.Controls("editSkill21"), Dropped("sk0001"))
-            Raise(window, "editEquip3_DragDrop", window.Controls("editSkill12"), Dropped("sk0001"))
+            Raise(window, "editer_DragDrop", window.Controls("editSkill11"), Dropped("sk0001"))
+            Raise(window, "editer_DragDrop", window.Controls("editSkill21"), Dropped("sk0001"))
+            Raise(window, "editer_DragDrop", window.Controls("editSkill12"), Dropped("sk0001"))
             Assert.Equal({"sk0001", "", "sk0001"}, {Room(window, 5)("skill11"), Room(window, 5)("skill21"), Room(window, 5)("skill12")})
             Assert.Equal("", window.Controls("editSkill21").Text)
         End Using

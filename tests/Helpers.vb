@@ -39,7 +39,7 @@ Module Helpers
     'Drops each id on a room box, as the mouse does
     Sub DropOnRoom(window As form1, num As Integer, ParamArray ids() As String)
         For Each id In ids
-            Raise(window, "Room31_DragDrop", window.Controls("Room" & num.ToString("00")), Dropped(id))
+            Raise(window, "Room_DragDrop", window.Controls("Room" & num.ToString("00")), Dropped(id))
         Next
     End Sub
 

@@ -56,7 +56,7 @@ Public Class JobTests
     <Fact>
     Sub PressingAnItemShowsItsCaptionWhileTheCaptionBoxIsTicked()
         Using window = StartWindow()
-            Raise(window, "freeListBox1_DragDrop", window.Controls("freeListBox1"), Dropped("sk0002"))
+            Raise(window, "freeListBox_DragDrop", window.Controls("freeListBox1"), Dropped("sk0002"))
             CType(window.Controls("captionCheck"), CheckBox).Checked = True
 
             Drag(CType(window.Controls("searchListBox1"), ListBox), 4, window.Controls("searchListBox1"))
@@ -76,7 +76,7 @@ Public Class JobTests
         Using window = StartWindow()
             Dim list = CType(window.Controls("freeListBox2"), ListBox)
             For Each id In {"mb0003", "mb0003", "eq0002"}
-                Raise(window, "freeListBox1_DragDrop", list, Dropped(id))
+                Raise(window, "freeListBox_DragDrop", list, Dropped(id))
             Next
             Assert.Equal({"ゴースト", "木の盾"}, Listed(list))
 
@@ -84,16 +84,16 @@ Public Class JobTests
             Assert.Equal("mb0003", Room(window, 5)("mobName1"))
             Assert.Contains("ゴースト", window.Controls("Room05").Text)
 
-            Raise(window, "freeListBox1_MouseDown", list, Clicks(MouseButtons.Right, 2))
+            Raise(window, "freeListBox_MouseDown", list, Clicks(MouseButtons.Right, 2))
             Assert.Equal({"木の盾"}, Listed(list))
             Assert.Equal({"eq0002", ""}, CType(Field(window, "freeList2"), String()).Take(2))
 
             'a full list that loses an item takes the next drop in its last slot
             For n = 1 To 30
-                Raise(window, "freeListBox1_DragDrop", list, Dropped("mb1" & n.ToString("000")))
+                Raise(window, "freeListBox_DragDrop", list, Dropped("mb1" & n.ToString("000")))
             Next
-            Raise(window, "freeListBox1_MouseDown", list, Clicks(MouseButtons.Right, 2))
-            Raise(window, "freeListBox1_DragDrop", list, Dropped("sk0001"))
+            Raise(window, "freeListBox_MouseDown", list, Clicks(MouseButtons.Right, 2))
+            Raise(window, "freeListBox_DragDrop", list, Dropped("sk0001"))
             Assert.Equal(31, list.Items.Count)
             Assert.Equal({"mb1030", "sk0001"}, CType(Field(window, "freeList2"), String()).Skip(29))
         End Using
@@ -103,18 +103,18 @@ Public Class JobTests
     Sub RightDoubleClicksClearARoomTheBossRoomAndEveryRoom()
         Using window = StartWindow()
             DropOnRoom(window, 5, "rm0003", "mb0001")
-            Raise(window, "RadioButton31_MouseDown", window.Controls("RadioButton05"), Clicks(MouseButtons.Right, 1))
+            Raise(window, "RadioButton_MouseDown", window.Controls("RadioButton05"), Clicks(MouseButtons.Right, 1))
             Assert.Equal("rm0003", Room(window, 5)("roomName"))
 
-            Raise(window, "RadioButton31_MouseDown", window.Controls("RadioButton05"), Clicks(MouseButtons.Right, 2))
+            Raise(window, "RadioButton_MouseDown", window.Controls("RadioButton05"), Clicks(MouseButtons.Right, 2))
             Assert.Equal({"", Nothing}, {Room(window, 5)("roomName"), Room(window, 5)("mobName1")})
             Assert.StartsWith("【 -- 】", window.Controls("Room05").Text)
 
             CType(window.Controls("RadioButton31"), RadioButton).PerformClick()
             window.Controls("maoName").Text = "大魔王"
-            Raise(window, "editEquip3_KeyDown", window.Controls("maoName"), New KeyEventArgs(Keys.Enter))
+            Raise(window, "editer_KeyDown", window.Controls("maoName"), New KeyEventArgs(Keys.Enter))
             Assert.StartsWith("【魔王部屋】" & vbCrLf & vbCrLf & "大魔王", window.Controls("Room31").Text)
-            Raise(window, "RadioButton31_MouseDown", window.Controls("RadioButton31"), Clicks(MouseButtons.Right, 2))
+            Raise(window, "RadioButton_MouseDown", window.Controls("RadioButton31"), Clicks(MouseButtons.Right, 2))
             Assert.StartsWith("【魔王部屋】" & vbCrLf & vbCrLf & "魔王", window.Controls("Room31").Text)
 
             DropOnRoom(window, 12, "rm0001", "mb0002")

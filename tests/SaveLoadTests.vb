@@ -14,16 +14,16 @@ Public Class SaveLoadTests
         DropOnRoom(window, 3, "rm0003", "ac0002", "mb0001", "eq0001", "mb0004")
         DropOnRoom(window, 12, "rm0004", "ac0001", "mb0003")
         CType(window.Controls("RadioButton03"), RadioButton).PerformClick()
-        Raise(window, "editEquip3_DragDrop", window.Controls("editSkill11"), Dropped("sk0001"))
-        Raise(window, "editEquip3_DragDrop", window.Controls("editMobPur1"), Dropped("eq0002"))
+        Raise(window, "editer_DragDrop", window.Controls("editSkill11"), Dropped("sk0001"))
+        Raise(window, "editer_DragDrop", window.Controls("editMobPur1"), Dropped("eq0002"))
         window.Controls("editRoomMemo").Text = "入口"
         Press(window, "Button1")
         CType(window.Controls("RadioButton31"), RadioButton).PerformClick()
         For Each drop In {"maoEquip:eq0003", "maoSkill1:sk0002", "maoPur:eq0001"}
-            Raise(window, "editEquip3_DragDrop", window.Controls(drop.Split(":"c)(0)), Dropped(drop.Split(":"c)(1)))
+            Raise(window, "editer_DragDrop", window.Controls(drop.Split(":"c)(0)), Dropped(drop.Split(":"c)(1)))
         Next
-        Raise(window, "freeListBox1_DragDrop", window.Controls("freeListBox1"), Dropped("mb0002"))
-        Raise(window, "freeListBox1_DragDrop", window.Controls("freeListBox3"), Dropped("sk0003"))
+        Raise(window, "freeListBox_DragDrop", window.Controls("freeListBox1"), Dropped("mb0002"))
+        Raise(window, "freeListBox_DragDrop", window.Controls("freeListBox3"), Dropped("sk0003"))
     End Sub
 
     'What the window shows of a dungeon: the 31 room boxes (a box never drawn is an empty room), the boss row and the free lists
@@ -85,7 +85,7 @@ Public Class SaveLoadTests
 
         Using window = StartWindow()
             DropOnRoom(window, 7, "rm0001", "mb0002")
-            Raise(window, "freeListBox1_DragDrop", window.Controls("freeListBox2"), Dropped("eq0002"))
+            Raise(window, "freeListBox_DragDrop", window.Controls("freeListBox2"), Dropped("eq0002"))
             Dim other = Shown(window)
             Press(window, "loadTXButton")
             Assert.Equal(other, Shown(window))
