@@ -8,11 +8,7 @@ Partial Public Class form1
     ''' can pass either a name or an id prefix type such as "rm" or "ac".
     ''' </summary>
     Function catchDataFromDual(target As String, index As String, type As String) As Object
-        Dim catchId As String = ""
-
-        catchId = catchDataFromNAME(target, "id", type)
-        catchId = catchDataFromID(catchId, index, True)
-        Return catchId
+        Return catchDataFromID(catchDataFromNAME(target, "id", type), index, True)
 
     End Function
     ''' <summary>
@@ -20,8 +16,6 @@ Partial Public Class form1
     ''' writes back the same values.
     ''' </summary>
     Function loadEdit(roomNum As String) As Object
-        Dim debugTextCheck As String = ""
-
         'Roomへのデータ取得
         editData.Item("roomName") = catchDataFromDual(roomData(roomNum).Item("roomName"), "id", "rm")
         editRoomName.Text = catchDataFromID(roomData(roomNum).Item("roomName"), "name", True)
@@ -125,10 +119,10 @@ Partial Public Class form1
                 Dim checkTextStr As String
                 For Index As Integer = 2 To editDataTableTextBox.Length - 2
 
-                    checkTextStr = editData.Item((editDataTable(Index) & mobNum).ToString)
+                    checkTextStr = editData.Item(editDataTable(Index) & mobNum)
                     ' The first two characters of the stored value are used as its type prefix, so
                     ' each mob entry must begin with a prefix such as "mb" or "eq".
-                    roomData(roomNum).Item((editDataTable(Index) & mobNum).ToString) = catchDataFromDual(checkTextStr, "id", Strings.Left(checkTextStr, 2))
+                    roomData(roomNum).Item(editDataTable(Index) & mobNum) = catchDataFromDual(checkTextStr, "id", Strings.Left(checkTextStr, 2))
 
                 Next Index
             Next mobNum
@@ -190,7 +184,7 @@ Partial Public Class form1
                 For mobNum As Integer = 0 To 4
                     For col As Integer = 2 To editDataTableTextBox.Length - 2
                         ' + binds tighter than &, so mobNum 0 builds the name ending in 1.
-                        control = Me.Controls((editDataTableTextBox(col) & mobNum + 1).ToString)
+                        control = Me.Controls(editDataTableTextBox(col) & mobNum + 1)
                         control.Text = ""
 
                     Next col
@@ -211,7 +205,7 @@ Partial Public Class form1
     Function outToRoom(roomNum As String) As Object
         Dim roomText As String = ""
         Dim addCheck As Boolean = False
-        Dim maxMobNum As String = ""
+        Dim maxMobNum As Integer
         Dim control As Object
 
         If roomData(roomNum).Item("roomName") <> "" Then
@@ -282,7 +276,7 @@ Partial Public Class form1
         roomText = roomText & vbCrLf & roomData(roomNum).Item("roomMemo")
 
         ' Pads the number to two digits, e.g. "5" becomes "Room05".
-        control = Me.Controls("Room" & roomNum.ToString.PadLeft(2, "0"c))
+        control = Me.Controls("Room" & roomNum.PadLeft(2, "0"c))
         control.text = roomText
 
         Return 0
@@ -349,7 +343,7 @@ Partial Public Class form1
         Room31.DoubleClick
         Dim roomNum As String
         Dim control As Object
-        roomNum = Strings.Right(sender.name.ToString, 2)
+        roomNum = Strings.Right(sender.name, 2)
         nowRoomBox = Me.Controls("Room" & roomNum)
         nowRoomNum = roomNum
         ' Keeps the radio selection in step with the room that was double-clicked; unlike the
@@ -401,15 +395,15 @@ Partial Public Class form1
         End If
 
         'Mobへのデータ出し入れ
-        If sender.name.ToString.Contains("editMobName") And Strings.Left(Id, 2) = "mb" Then
+        If sender.name.Contains("editMobName") And Strings.Left(Id, 2) = "mb" Then
             sender.text = catchDataFromID(Id, "name", True)
             editData.Item("mobName" & Strings.Right(sender.name, 1)) = Id
 
         End If
 
         ' 所持装備へのデータ出し入れ
-        If (sender.name.ToString.Contains("editEquip") Or sender.name.ToString.Contains("maoEquip")) And
-                Not sender.name.ToString.Contains("Pur") Then
+        If (sender.name.Contains("editEquip") Or sender.name.Contains("maoEquip")) And
+                Not sender.name.Contains("Pur") Then
             ' Equipment fields accept both mob ids and equipment ids.
             If Strings.Left(Id, 2) = "mb" Or Strings.Left(Id, 2) = "eq" Then
                 Select Case Strings.Left(sender.name, 3)
@@ -426,7 +420,7 @@ Partial Public Class form1
         End If
 
         ' スキルへのデータ出し入れ
-        If sender.name.ToString.Contains("editSkill") Or sender.name.ToString.Contains("maoSkill") Then
+        If sender.name.Contains("editSkill") Or sender.name.Contains("maoSkill") Then
             If Strings.Left(Id, 2) = "sk" Then
                 editAddSkill(sender, Id)
 
@@ -434,7 +428,7 @@ Partial Public Class form1
 
         End If
         '購入可能装備
-        If sender.name.ToString.Contains("Pur") Then
+        If sender.name.Contains("Pur") Then
             ' Dropped names are appended to the existing text, and the whole display text, not an
             ' id, is stored.
             sender.text = sender.text & catchDataFromID(Id, "name", True)
@@ -453,7 +447,7 @@ Partial Public Class form1
 
 
         End If
-        If sender.name.ToString.Contains("Memo") Then
+        If sender.name.Contains("Memo") Then
             sender.text = sender.text & catchDataFromID(Id, "name", True)
             editData.Item("roomMemo") = sender.text
         End If

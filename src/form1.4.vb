@@ -10,7 +10,7 @@ Partial Public Class form1
     '初期化
     Private Sub form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'homePointをとりあえず決めとく
-        homePoint = New Point(editMobName1.Location.X, editMobName1.Location.Y)
+        homePoint = editMobName1.Location
 
         ' Every room gets its own Hashtable with a 30-slot pool of empty strings.
         For i As Integer = 0 To roomData.Length - 1
@@ -22,8 +22,7 @@ Partial Public Class form1
         searchListBox1.Items.Clear()
 
         'データベース読み込む
-        Dim ReadLenght As Integer = 0
-        ReadLenght += readDataBase("acc,equip,skill,mob,room")
+        readDataBase("acc,equip,skill,mob,room")
 
         '魔王部屋のみ例外で作る
         roomData(31)("roomName") = "魔王部屋"
@@ -231,12 +230,9 @@ Partial Public Class form1
 
     '素材情報を取る
     Public Function catchDataFromID(ByVal id As String, ByVal index As String, ByVal about As Boolean)
-        Dim returnString As String = ""
         'IDだけでどの素材かを振り分ける
+        ' Strings.Left returns "" for Nothing, so this runs safely before the null check.
         Dim mId As String = Strings.Left(id, 2)
-        ' Strings.Left and Strings.Right return "" for Nothing, so these run safely before the
-        ' null check.
-        Dim sId As String = Strings.Right(id, 4)
         If id Is Nothing Then
             Return ""
 
@@ -252,36 +248,31 @@ Partial Public Class form1
                         If roomDataBase(i)("id") = id Then
                             ' index is a Hashtable key such as "name" or "caption". A key that is
                             ' not there gives Nothing, and CStr turns that into "".
-                            returnString = CStr(roomDataBase(i)(index))
-                            Return returnString
+                            Return CStr(roomDataBase(i)(index))
                         End If
                     Next
                 Case "mb"
                     For i As Integer = 0 To mobDataBase.Length - 1
                         If mobDataBase(i)("id") = id Then
-                            returnString = CStr(mobDataBase(i)(index))
-                            Return returnString
+                            Return CStr(mobDataBase(i)(index))
                         End If
                     Next
                 Case "sk"
                     For i As Integer = 0 To skillDataBase.Length - 1
                         If skillDataBase(i)("id") = id Then
-                            returnString = CStr(skillDataBase(i)(index))
-                            Return returnString
+                            Return CStr(skillDataBase(i)(index))
                         End If
                     Next
                 Case "eq"
                     For i As Integer = 0 To equipDataBase.Length - 1
                         If equipDataBase(i)("id") = id Then
-                            returnString = CStr(equipDataBase(i)(index))
-                            Return returnString
+                            Return CStr(equipDataBase(i)(index))
                         End If
                     Next
                 Case "ac"
                     For i As Integer = 0 To accDataBase.Length - 1
                         If accDataBase(i)("id") = id Then
-                            returnString = CStr(accDataBase(i)(index))
-                            Return returnString
+                            Return CStr(accDataBase(i)(index))
                         End If
                     Next
             End Select
@@ -297,7 +288,7 @@ Partial Public Class form1
                 Return id
 
             Else
-                Return returnString
+                Return ""
             End If
         End If
     End Function

@@ -3,7 +3,6 @@ Partial Public Class form1
 
     Public Function catchDataFromNAME(target As String, index As String, type As String)
         Dim result As String = ""
-        Dim n2 As String = Strings.Right(target, 4)
         If target Is Nothing Then
             Return ""
         End If
@@ -59,7 +58,6 @@ Partial Public Class form1
     Public Function catchTableFromID(target As String)
         Dim result As Hashtable
         Dim prefix As String = Strings.Left(target, 2)
-        Dim n2 As String = Strings.Right(target, 4)
 
         ' The first two characters of the id pick the table, so "mb…" ids only search monsters;
         ' without a match Nothing is returned.
@@ -120,8 +118,8 @@ Partial Public Class form1
 
         ci = System.Globalization.CultureInfo.CurrentCulture.CompareInfo
 
-        Dim typeList() As String = type.Split(CChar(","))
-        Dim elemList() As String = elem.Split(CChar(","))
+        Dim typeList() As String = type.Split(","c)
+        Dim elemList() As String = elem.Split(","c)
         Dim hitFlag As Boolean
         Dim s As Integer
         For v = 0 To typeList.Length - 1
@@ -181,7 +179,7 @@ Partial Public Class form1
             Case "all"
                 Dim ei As Integer
                 For ei = 0 To editDataTable.Length - 1
-                    Call initHS(roomData, editDataTable(ei))
+                    initHS(roomData, editDataTable(ei))
                 Next
             Case Else
         End Select
@@ -215,7 +213,6 @@ Partial Public Class form1
 
         Dim freeList() As String
         Dim out As String = ""
-        Dim out2 As String = ""
         ' Sections are split by $a$, records by $b$, and boss key/value pairs by $c$; room fields
         ' use $d$ instead.
         out = out & "maoData" & "$b$" & "maoName" & "$c$" & maoData("maoName")
@@ -249,11 +246,11 @@ Partial Public Class form1
         out = out & "$a$freeList"
         For i = 1 To 3
             Select Case i
-                Case "3"
+                Case 3
                     freeList = freeList3
-                Case "2"
+                Case 2
                     freeList = freeList2
-                Case "1"
+                Case 1
                     freeList = freeList1
             End Select
             out = out & "$b$freeList" & i
@@ -270,7 +267,6 @@ Partial Public Class form1
         DebugTextBox.Text = out
         Dim outQR As String = compressText(out)
         DebugTextBox.Text = outQR
-        Dim dt As String = DateTime.Now.ToString(" yy-mm-dd-HH-mm-ss")
         ' The format comes from the last three characters, case-sensitive; any other ending writes
         ' nothing.
         Select Case Strings.Right(targetFile, 3)
@@ -280,8 +276,7 @@ Partial Public Class form1
                 saveTextBox.Text = outQR
                 ' Passing False overwrites an existing file instead of appending.
                 Using sw As New IO.StreamWriter(targetFile, False)
-                    Dim s As String = outQR
-                    sw.WriteLine(s)
+                    sw.WriteLine(outQR)
                 End Using
         End Select
         Return 0

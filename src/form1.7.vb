@@ -2,17 +2,15 @@ Partial Public Class form1
     Inherits System.Windows.Forms.Form
 
     Public Function editAddSkill(sender As Object, present As String)
-        Dim text As String = ""
         Dim addSkillOK As Boolean = True
         ' Only names starting with "edi" or "mao" are checked for duplicates and written to
         ' editData; any other sender still receives the caption at the end.
-        Dim operand As String = Microsoft.VisualBasic.Left(sender.name, 3)
-        Select Case operand
+        Select Case Microsoft.VisualBasic.Left(sender.name, 3)
             Case "edi"
                 ' In a name like "editSkill23", index 9 is the skill slot and index 10 the mob
                 ' number, so sNum is "3" and the loop checks editSkill13 to editSkill43, the four
                 ' slots of that mob.
-                Dim sNum As String = sender.name.ToString.Substring(10, 1)
+                Dim sNum As String = sender.name.Substring(10, 1)
                 For er As Integer = 0 To 3
                     Dim s As Control = Me.Controls("editSkill" & (er + 1) & sNum)
                     ' The sender itself is skipped so dropping a skill onto the slot that already
@@ -24,7 +22,6 @@ Partial Public Class form1
                     End If
                 Next
             Case "mao"
-                Dim sNum As String = Microsoft.VisualBasic.Right(sender.name, 1)
                 For ms As Integer = 0 To 4
                     Dim s As Control = Me.Controls("maoSkill" & (ms + 1))
                     If s.Text <> "" And sender.name <> s.Name Then
@@ -67,7 +64,7 @@ Partial Public Class form1
                     setCaption(itemValue, 1)
                     ' DoDragDrop blocks until the drop ends; the payload is the id string, which
                     ' the free lists accept in DragEnter.
-                    Dim result As DragDropEffects = lst.DoDragDrop(itemValue.ToString(), DragDropEffects.All)
+                    lst.DoDragDrop(itemValue, DragDropEffects.All)
 
                 ElseIf itemValue = "" Then
                     'error
@@ -122,7 +119,7 @@ Partial Public Class form1
                 If itemValue <> "" Then
                     'success
                     setCaption(itemValue, 1)
-                    Dim result As DragDropEffects = lst.DoDragDrop(itemValue.ToString(), DragDropEffects.All)
+                    lst.DoDragDrop(itemValue, DragDropEffects.All)
 
                 ElseIf itemValue = "" Then
                     'error
@@ -198,7 +195,6 @@ Partial Public Class form1
         Dim conditionName As String = ""
         Dim buf = Nothing
         Dim tab = Nothing
-        Dim addComma As Boolean = False
         Dim needComma = ""
 
 
@@ -224,8 +220,6 @@ Partial Public Class form1
                             ' typeCheckrm and typeChecksk give "rm,sk".
                             keyValue = keyValue & Microsoft.VisualBasic.Right(buf.name, 2)
 
-                            addComma = True
-
                         End If
                     End If
                 Next
@@ -239,13 +233,11 @@ Partial Public Class form1
                     tab = searchTab1.Controls.Item("searchPage" & x)
                     'サブタブ内の要素
                     For Each buf In tab.controls
-                        If buf.name.ToString.Contains("elemCheck") Then
+                        If buf.name.Contains("elemCheck") Then
                             If buf.checked Then
                                 If keyValue <> "" Then needComma = ","
 
                                 keyValue = keyValue & needComma & buf.text
-
-                                addComma = True
                             End If
                         End If
                     Next
@@ -325,7 +317,7 @@ Partial Public Class form1
 
     Private Sub freeListBox_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles freeListBox1.DragDrop, freeListBox2.DragDrop, freeListBox3.DragDrop
 
-        Dim itemText As String = CType(e.Data.GetData(GetType(System.String)), String)
+        Dim itemText As String = e.Data.GetData(GetType(String))
         Dim listNum As String = Microsoft.VisualBasic.Right(sender.name, 1)
 
         Select Case listNum
@@ -363,14 +355,13 @@ Partial Public Class form1
 
     '全てのチェックボックスの解除
     Public Function clearTab(target As String)
-        Dim tab = Me.Controls.Item(target)
         Dim buf = Nothing
 
         For x As Integer = 1 To 4
             buf = searchTab1.Controls.Item("searchPage" & x)
 
             For Each ch In buf.Controls
-                If ch.name.ToString.Contains("elemCheck") Then
+                If ch.name.Contains("elemCheck") Then
                     ' Each box that actually changes raises its CheckedChanged handler, so the
                     ' search reruns once per box cleared.
                     ch.checked = False
@@ -463,18 +454,13 @@ Partial Public Class form1
         Dim ctrl As Object = Nothing
         Dim roomlist As String()
         Dim i As Integer = 0
-        Dim indexNumber As Integer = 0
 
         Select Case target
             Case "up"
-                indexNumber = 1
-
                 ctrl = scopUpper
                 roomlist = {"01", "02", "03", "04", "05", "06"}
 
             Case "down"
-                indexNumber = 25
-
                 ctrl = scopDowner
                 roomlist = {"25", "26", "27", "28", "29", "30"}
 
@@ -499,10 +485,7 @@ Partial Public Class form1
     End Sub
 
     Public Function screenshot(target As String)
-        Dim region As Object = getRectan(target)
-
-        ' A Nothing region falls back to an empty rectangle.
-        Dim rect As Rectangle = If(region, New Rectangle())
+        Dim rect As Rectangle = getRectan(target)
 
         Dim bmp As New Bitmap(rect.Width, rect.Height, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
         Using g As Graphics = Graphics.FromImage(bmp)

@@ -100,8 +100,6 @@ Partial Public Class form1
 
     'add to caption
     Function setCaption(target As String, targetNum As String)
-        Dim targetcon As Control
-        targetcon = Me.Controls("selectedCaption" & targetNum)
         selectedCaption1.Text = catchDataFromID(target, "caption", False)
         Return 0
     End Function
@@ -124,11 +122,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub loadTXButton_Click(sender As Object, e As EventArgs) Handles loadTXButton.Click
-        Dim data As String = ""
-        If Not saveTextBox.Text = "" Then
-            data = saveTextBox.Text
-        End If
-        loadFile(data)
+        loadFile(saveTextBox.Text)
     End Sub
 
     Function clearRoom(target As String)
@@ -226,19 +220,19 @@ Partial Public Class form1
             loadEdit(num)
         End If
     End Sub
-    Function addToRoom(targetText As String, num As VariantType)
+    Function addToRoom(targetText As String, num As Integer)
         ' The first two characters of the dragged text pick the target: "mb" for a monster, "eq"
         ' for equipment, "rm" for a room, "ac" for an accessory. Any other prefix is ignored.
         Dim prefix As String = Strings.Left(targetText, 2)
         ' checkRoomType returns the room's slot count, so the loops below run from slot 1 to that
         ' count. A count of 3 gives insert_num 2, covering mobName1 to mobName3. When every slot
         ' is filled, the drop is ignored.
-        Dim insert_num As String = Integer.Parse(checkRoomType(roomData(num)("roomName"), "num")) - 1
+        Dim insert_num As Integer = Integer.Parse(checkRoomType(roomData(num)("roomName"), "num")) - 1
         Dim i As Integer
 
         Select Case prefix
             Case "mb"
-                For i = 0 To CInt(insert_num)
+                For i = 0 To insert_num
                     If roomData(num)("mobName" & i + 1) Is Nothing Or roomData(num)("mobName" & i + 1) = "" Then
                         roomData(num)("mobName" & i + 1) = targetText
                         Exit For
@@ -248,7 +242,7 @@ Partial Public Class form1
                     End If
                 Next
             Case "eq"
-                For i = 0 To CInt(insert_num)
+                For i = 0 To insert_num
                     If roomData(num)("mobEquip" & i + 1) Is Nothing Or roomData(num)("mobEquip" & i + 1) = "" Then
                         roomData(num)("mobEquip" & i + 1) = targetText
                         Exit For
@@ -276,8 +270,8 @@ Partial Public Class form1
     End Sub
 
     Function updateEditDataFromEditor(sender) As Object
-        Dim ind As String = getIndexFromEditer(CStr(sender.name))
-        Dim typ As String = getTypeFromEditer(CStr(sender.name))
+        Dim ind As String = getIndexFromEditer(sender.name)
+        Dim typ As String = getTypeFromEditer(sender.name)
 
         ' Rejected text is not stored and nothing is refreshed. The user's text stays in the box.
         If checkNGchar(sender.text) = False Or sender.text.length > 25 Then

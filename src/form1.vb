@@ -1,4 +1,4 @@
-Imports zxing
+Imports ZXing
 Imports System.Drawing.Imaging
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
