@@ -74,7 +74,7 @@ Public Class EditorTests
             window.Controls("editMobName2").Text = "ゴブリン"
             Raise(window, "editer_KeyDown", window.Controls("editMobName2"), New KeyEventArgs(Keys.Enter))
             window.Controls("editRoomMemo").Text = "入口"
-            CType(window.Controls("Button1"), Button).PerformClick()
+            Press(window, "Button1")
 
             Assert.Equal("mb0002", Room(window, 5)("mobName2"))
             Assert.Equal({"【中部屋】", "", "ゴースト", "ゴブリン", "", "入口"}, Lines(window.Controls("Room05")))

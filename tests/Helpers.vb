@@ -43,6 +43,10 @@ Module Helpers
         Next
     End Sub
 
+    Sub Press(window As form1, name As String)
+        CType(window.Controls(name), Button).PerformClick()
+    End Sub
+
     Function Clicks(button As MouseButtons, count As Integer) As MouseEventArgs
         Return New MouseEventArgs(button, count, 5, 5, 0)
     End Function

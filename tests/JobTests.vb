@@ -29,7 +29,7 @@ Public Class JobTests
             Assert.Equal({"木の盾", "火炎の息", "鉄壁", "ドラゴン"}, Listed(window.Controls("searchListBox1")))
             Assert.Equal("防御 火傷", window.Controls("Label14").Text)
 
-            CType(window.Controls("Button2"), Button).PerformClick()
+            Press(window, "Button2")
             Assert.False(CType(Box(window, "elemCheck26"), CheckBox).Checked Or CType(Box(window, "elemCheck18"), CheckBox).Checked)
             Assert.Equal(17, Listed(window.Controls("searchListBox1")).Length)
         End Using

@@ -5,10 +5,6 @@ Public Class SaveLoadTests
         Return IO.Path.Combine(folder, name)
     End Function
 
-    Private Shared Sub Press(window As form1, name As String)
-        CType(window.Controls(name), Button).PerformClick()
-    End Sub
-
     'Rooms, accessories, mobs, equipment, skills, purchase text, a memo, the boss's fields and free-list items, put in as a user does
     Private Shared Sub Fill(window As form1)
         DropOnRoom(window, 3, "rm0003", "ac0002", "mb0001", "eq0001", "mb0004")
